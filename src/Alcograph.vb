@@ -402,7 +402,7 @@ Public Class Alcograph
             If c2 > 12 Then
                 c2 = c2 - 12
             End If
-            g.DrawLine(pBlue, (28 + i * 12) * f, (80 - 40 * t(c1)) * f, (40 + i * 12) * f, (80 - 40 * t(c2)) * f)
+            g.DrawLine(pBlue, (28 + i * 12) * f, CInt((80 - 40 * t(c1)) * f), (40 + i * 12) * f, CInt((80 - 40 * t(c2)) * f))
 
         Next i
         c1 = Val(Mid(heure1.Text, 1, 2)) + 11
@@ -416,7 +416,7 @@ Public Class Alcograph
             c2 = 0
         End If
 
-        g.DrawLine(pBlue, 172 * f, (80 - 40 * t(c1)) * f, 184 * f, (80 - 40 * c2) * f)
+        g.DrawLine(pBlue, 172 * f, CInt((80 - 40 * t(c1)) * f), 184 * f, CInt((80 - 40 * c2) * f))
 
     End Sub
 
