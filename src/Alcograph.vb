@@ -254,6 +254,14 @@ Public Class Alcograph
             g.DrawString(debut - 3, f1, bl, 145 * f, 85 * f)
         End If
         g.DrawString(debut & " (Heure)", f1, bl, 181 * f, 85 * f)
+        ' The frame is done and only pBlue draws after it, so the rest are released here.
+        b.Dispose()
+        bl.Dispose()
+        p.Dispose()
+        pBlack.Dispose()
+        pRed.Dispose()
+        rb.Dispose()
+        f1.Dispose()
         For i = 1 To 12
             t(i) = 0
         Next
@@ -268,6 +276,7 @@ Public Class Alcograph
         vpoid = Val(Mid(poid.Text, 1, 3))
         ' Without a weight or a first slot, only the empty frame is drawn.
         If vpoid = 0 Or Val(Mid(heure1.Text, 1, 2)) = 0 Then
+            pBlue.Dispose()
             Exit Sub
         End If
 
@@ -417,6 +426,7 @@ Public Class Alcograph
         End If
 
         g.DrawLine(pBlue, 172 * f, CInt((80 - 40 * t(c1)) * f), 184 * f, CInt((80 - 40 * c2) * f))
+        pBlue.Dispose()
 
     End Sub
 
