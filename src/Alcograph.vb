@@ -193,14 +193,14 @@ Public Class Alcograph
     ''' collects empty slots, since Val of empty text is 0, and is never drawn.
     ''' </summary>
     Public Sub graph()
-        Dim b As SolidBrush, bl As SolidBrush, p As Pen, pBlack As Pen, pBlue As Pen, pRed As Pen, rb As Pen, f1 As Font
+        Dim b As SolidBrush, bl As SolidBrush, p As Pen, pBlack As Pen, pBlue As Pen, pRed As Pen, pGray As Pen, f1 As Font
         Dim t(12) As Double, tm(12) As Boolean
 
         pBlack = New Pen(Color.Black)
         p = New Pen(Color.Black, f)
         pBlue = New Pen(Color.Blue, f)
         pRed = New Pen(Color.Red)
-        rb = New Pen(Color.Gray)
+        pGray = New Pen(Color.Gray)
         b = New SolidBrush(Color.White)
         bl = New SolidBrush(Color.Black)
         f1 = New Font("Tahoma", 5, FontStyle.Bold)
@@ -212,7 +212,7 @@ Public Class Alcograph
         g.DrawLine(p, 40 * f, 30 * f, 40 * f, 82 * f)
         g.DrawLine(p, 35 * f, 80 * f, 190 * f, 80 * f)
         g.DrawLine(pRed, 35 * f, 60 * f, 190 * f, 60 * f)
-        g.DrawLine(rb, 35 * f, 40 * f, 190 * f, 40 * f)
+        g.DrawLine(pGray, 35 * f, 40 * f, 190 * f, 40 * f)
         g.DrawLine(pBlack, 37 * f, 70 * f, 40 * f, 70 * f)
         g.DrawLine(pBlack, 37 * f, 50 * f, 40 * f, 50 * f)
         ' There are thirteen ticks 12 pixels apart, one per hour from 40 to 184, with a longer
@@ -260,7 +260,7 @@ Public Class Alcograph
         p.Dispose()
         pBlack.Dispose()
         pRed.Dispose()
-        rb.Dispose()
+        pGray.Dispose()
         f1.Dispose()
         For i = 1 To 12
             t(i) = 0
