@@ -11,7 +11,7 @@ Public Class Alcograph
     Public c, f, debut, vpoid, ii As Integer
     Public coef, c1, c2 As Double
     Private g As Graphics = Me.CreateGraphics
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Alcograph_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' f is an Integer, so the ratio is rounded: a 480-pixel-wide screen gives 2, a 240-pixel
         ' one gives 1.
         f = Screen.PrimaryScreen.WorkingArea.Width / 240

@@ -14,7 +14,7 @@ Public Class Help
     ''' <summary>
     ''' Repeats Button1_Click so the window opens on the Général tab; change both together.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Help_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Change la couleur des buttons:
         Button1.BackColor = Color.White
         ' Every handler sets all four colours since any tab may have been the selected one; white
